@@ -226,6 +226,7 @@ Public Class Main
                                 xBuyChickenOnFarm.TimerBiten.Interval = 5000 / xLevel
                                 xBuyChickenOnFarm.TimerBiten.Enabled = True
                                 xBuyChickenOnFarm.TimerChickenHunger.Stop()
+                                Exit For
                             Else
                                 xBuyChickenOnFarm.TimerChickenHunger.Enabled = True
                             End If
@@ -288,6 +289,7 @@ Public Class Main
                                 xBuyCowOnFarm.TimerBiten.Interval = 5000 / xLevel
                                 xBuyCowOnFarm.TimerBiten.Enabled = True
                                 xBuyCowOnFarm.TimerCowHunger.Stop()
+                                Exit For
                             Else
                                 xBuyCowOnFarm.TimerCowHunger.Enabled = True
                             End If
