@@ -78,11 +78,34 @@ Public MustInherit Class Farm
         Return texts
     End Function
 
+    Protected Const Title As String = "Protect The Grandpa's Farm"
+
+    ''' <summary>Starts the program as a player does, in this test's working directory.</summary>
+    Protected Function Launch() As Process
+        Return Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ProtectTheGrandpasFarm.exe") & """") With {.UseShellExecute = False, .WorkingDirectory = Dir})
+    End Function
+
+    ''' <summary>Waits for the window of this title, then clicks it at x, y as a player does.</summary>
+    Protected Shared Sub ClickWindow(name As String, x As Integer, y As Integer)
+        Using xdotool = Process.Start(New ProcessStartInfo("timeout", $"30 xdotool search --sync --onlyvisible --name ""^{name}$"" sleep 1 mousemove --window %1 {x} {y} click 1") With {.UseShellExecute = False})
+            xdotool.WaitForExit()
+            Assert.Equal(0, xdotool.ExitCode)
+        End Using
+    End Sub
+
+    ''' <summary>Whether the program ends cleanly within ten seconds; it is killed otherwise.</summary>
+    Protected Shared Function Ends(program As Process) As Boolean
+        If program.WaitForExit(10000) Then Return program.ExitCode = 0
+        program.Kill()
+        Return False
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f In Application.OpenForms.OfType(Of Form)().ToList()
             f.Dispose()
         Next
         ProtectTheGrandpasFarm.My.MyProject.Forms.GameForm = Nothing
+        Application.DoEvents()
         Environment.CurrentDirectory = Path.GetTempPath()
         Directory.Delete(Dir, True)
     End Sub
