@@ -34,6 +34,18 @@ Public MustInherit Class Farm
         Return Game.Controls.OfType(Of T)().Single(Function(c) c.Visible)
     End Function
 
+    ''' <summary>The one Point window that is open now.</summary>
+    Protected Shared Function PointWindow() As Point
+        Return Application.OpenForms.OfType(Of Point)().Single()
+    End Function
+
+    ''' <summary>Clicks the screen's back button and checks that a new Home is shown instead.</summary>
+    Protected Sub AssertBackGoesHome(screen As Control, back As Control)
+        Click(back)
+        Assert.False(screen.Visible)
+        Assert.NotSame(Game.Home1, Shown(Of Home)())
+    End Sub
+
     Protected Function StartGame() As Main
         MouseUp(Start().BtnHomeStart)
         Return Shown(Of Main)()

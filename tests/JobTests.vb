@@ -26,9 +26,7 @@ Public Class JobTests
         Dim howto = Shown(Of HowToPlay)()
         Assert.NotNull(howto.BannerHowto.Image)
         Assert.NotNull(howto.HowtoContent.Image)
-        Click(howto.btnBack)
-        Assert.False(howto.Visible)
-        Assert.NotSame(Game.Home1, Shown(Of Home)())
+        AssertBackGoesHome(howto, howto.btnBack)
     End Sub
 
     <Fact>
@@ -37,18 +35,14 @@ Public Class JobTests
         MouseUp(Start().BtnHomeHighest)
         Dim highest = Shown(Of HighScore)()
         Assert.Equal("4500", highest.LabelScore.Text)
-        Click(highest.btnBack)
-        Assert.False(highest.Visible)
-        Assert.NotSame(Game.Home1, Shown(Of Home)())
+        AssertBackGoesHome(highest, highest.btnBack)
     End Sub
 
     <Fact>
     Public Sub Job5_CreditsGoBack()
         MouseUp(Start().BtnHomeCredits)
         Dim credits = Shown(Of Credit)()
-        Click(credits.btnBack)
-        Assert.False(credits.Visible)
-        Assert.NotSame(Game.Home1, Shown(Of Home)())
+        AssertBackGoesHome(credits, credits.btnBack)
     End Sub
 
     <Fact>
@@ -159,7 +153,7 @@ Public Class JobTests
         Dim main = StartGame()
         main.LabelScore.Text = "300"
         Click(main.BtnMainQuit)
-        Dim point = Application.OpenForms.OfType(Of Point)().Single()
+        Dim point = PointWindow()
         Assert.Equal({"300", "200", "100"}, {point.GamePoint.Text, point.ChickenTotal.Text, point.CowTotal.Text})
         Assert.False(main.TimerGlobal.Enabled)
         Assert.False(main.Chicken1.TimerChickenHunger.Enabled)
@@ -173,7 +167,7 @@ Public Class JobTests
         main.LabelScore.Text = "250"
         main.KilledTotal.Text = "3"
         Click(main.BtnMainQuit)
-        Dim point = Application.OpenForms.OfType(Of Point)().Single()
+        Dim point = PointWindow()
         Assert.Equal({"250", "200", "100", "3000", "3550"}, {point.GamePoint.Text, point.ChickenTotal.Text, point.CowTotal.Text, point.Killed.Text, point.FinalScore.Text})
         Assert.True(point.LblHighScore.Visible)
         Assert.Equal("3550", File.ReadAllText("HighestScore.txt"))

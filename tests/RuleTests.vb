@@ -117,7 +117,7 @@ Public Class RuleTests
         Tick(main.Chicken1.TimerChickenHunger, 9)
         Assert.Empty(Application.OpenForms.OfType(Of Point)())
         Tick(main.Chicken2.TimerChickenHunger, 9)
-        Dim point = Application.OpenForms.OfType(Of Point)().Single()
+        Dim point = PointWindow()
         Assert.Equal({"500", "2000", "2500"}, {point.GamePoint.Text, point.Killed.Text, point.FinalScore.Text})
     End Sub
 
@@ -125,7 +125,7 @@ Public Class RuleTests
     Public Sub ATieWithTheBestScoreIsNotSaved()
         File.WriteAllText("HighestScore.txt", "300")
         Click(StartGame().BtnMainQuit)
-        Dim point = Application.OpenForms.OfType(Of Point)().Single()
+        Dim point = PointWindow()
         Assert.Equal("300", point.FinalScore.Text)
         Assert.False(point.LblHighScore.Visible)
         Assert.Equal("300", File.ReadAllText("HighestScore.txt"))
@@ -136,12 +136,12 @@ Public Class RuleTests
         Dim main = StartGame()
         main.LabelScore.Text = "900"
         Click(main.BtnMainQuit)
-        Click(Application.OpenForms.OfType(Of Point)().Single().BtnPlayAgain)
+        Click(PointWindow().BtnPlayAgain)
         Dim again = Shown(Of Main)()
         Assert.Equal("0", again.LabelScore.Text)
         Assert.Equal("Highest Score : 1200", again.LabelHighest.Text)
         Click(again.BtnMainQuit)
-        Click(Application.OpenForms.OfType(Of Point)().Single().BtnMainMenu)
+        Click(PointWindow().BtnMainMenu)
         Assert.True(Shown(Of Home)().Visible)
     End Sub
 
