@@ -80,14 +80,14 @@ Public Class Chicken
     End Sub
 
     ''' <summary>
-    ''' One feed gives stage 1, two to four give stage 2, and five or more give stage 3 and start
-    ''' laying.
+    ''' One feed gives stage 1, two to four give stage 2, and five or more give stage 3; the fifth
+    ''' starts laying.
     ''' </summary>
     Sub Grow(ByVal FeedCount As Integer)
         If FeedCount >= 5 Then
             ChickenOld = 3
             ChickenImage.Image = My.Resources.chicken
-            TimerLay.Enabled = True
+            If FeedCount = 5 Then TimerLay.Enabled = True
         ElseIf FeedCount >= 2 Then
             ChickenOld = 2
             ChickenImage.Image = My.Resources.mediumchicken

@@ -94,7 +94,7 @@ Public Class Cow
         If FeedCount >= 5 Then
             CowOld = 2
             Me.CowImage.Image = My.Resources.cow
-            TimerProduce.Enabled = True
+            If FeedCount = 5 Then TimerProduce.Enabled = True
         Else
             CowOld = 1
             Me.CowImage.Image = My.Resources.smallcow
