@@ -90,6 +90,15 @@ Public MustInherit Class Farm
         Return texts
     End Function
 
+    ''' <summary>Clicks the hammer nine times, which empties a tiger's bar; returns the message boxes.</summary>
+    Protected Shared Function HammerTheTiger(main As Main) As List(Of String)
+        Return Boxes(Sub()
+                         For i = 1 To 9
+                             Click(main.BtnMainHammer)
+                         Next
+                     End Sub)
+    End Function
+
     Protected Const Title As String = "Protect The Grandpa's Farm"
 
     ''' <summary>Starts the program as a player does, in this test's working directory.</summary>

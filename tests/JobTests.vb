@@ -125,12 +125,7 @@ Public Class JobTests
         Assert.Equal(2500, main.Chicken1.TimerBiten.Interval)
         Tick(main.Chicken1.TimerBiten)
         Assert.Equal(40, main.Chicken1.HealthMeter.Height)
-        Dim boxes = Farm.Boxes(Sub()
-                                   For i = 1 To 9
-                                       Click(main.BtnMainHammer)
-                                   Next
-                               End Sub)
-        Assert.Equal({"You kill the tiger, prized 2000"}, boxes)
+        Assert.Equal({"You kill the tiger, prized 2000"}, HammerTheTiger(main))
         Assert.True(tiger.IsDisposed)
         Assert.Equal(2000, Score(main))
         Assert.Equal("1", main.KilledTotal.Text)

@@ -92,19 +92,14 @@ Public Class RuleTests
     <Fact>
     Public Sub EachTigerComesAtAHigherLevelBitesFasterAndPaysMore()
         Dim main = StartGame()
-        Dim hammer = Sub()
-                         For i = 1 To 9
-                             Click(main.BtnMainHammer)
-                         Next
-                     End Sub
         Tick(main.TimerGlobal)
-        Boxes(hammer)
+        HammerTheTiger(main)
         Assert.True(main.Cow2.TimerCowHunger.Enabled)
         Assert.False(main.Cow2.TimerBiten.Enabled)
         Tick(main.TimerGlobal)
         Assert.Equal(4, main.Controls.OfType(Of Tiger)().Single().Level)
         Assert.Equal(1250, main.Cow2.TimerBiten.Interval)
-        Assert.Equal({"You kill the tiger, prized 8000"}, Boxes(hammer))
+        Assert.Equal({"You kill the tiger, prized 8000"}, HammerTheTiger(main))
         Assert.Equal(10000, Score(main))
     End Sub
 
