@@ -55,15 +55,15 @@ Public Class Chicken
         If HealthMeter.Height <= 0 Then
             Me.Hide()
             ' This relies on the order of the parent's labels, and their Text must hold a number.
-            CType(Me.Parent.Controls.OfType(Of Label)().ElementAt(3), Label).Text -= 1
+            Me.Parent.Controls.OfType(Of Label)().ElementAt(3).Text -= 1
             ' The score screen opens only when labels 4 and 3 both read zero.
-            If CType(Me.Parent.Controls.OfType(Of Label)().ElementAt(4), Label).Text = 0 And CType(Me.Parent.Controls.OfType(Of Label)().ElementAt(3), Label).Text = 0 Then
+            If Me.Parent.Controls.OfType(Of Label)().ElementAt(4).Text = 0 And Me.Parent.Controls.OfType(Of Label)().ElementAt(3).Text = 0 Then
                 TimerBiten.Stop()
                 TimerChickenHunger.Stop()
                 Dim NewPoint As New Point()
-                NewPoint.PassedText = CType(Me.Parent.Controls.OfType(Of Label)().ElementAt(0), Label).Text
-                NewPoint.HighScore = CType(Me.Parent.Controls.OfType(Of Label)().ElementAt(9), Label).Text
-                NewPoint.Killeds = Convert.ToInt64(CType(Me.Parent.Controls.OfType(Of Label)().ElementAt(1), Label).Text)
+                NewPoint.PassedText = Me.Parent.Controls.OfType(Of Label)().ElementAt(0).Text
+                NewPoint.HighScore = Me.Parent.Controls.OfType(Of Label)().ElementAt(9).Text
+                NewPoint.Killeds = Convert.ToInt64(Me.Parent.Controls.OfType(Of Label)().ElementAt(1).Text)
                 NewPoint.Show()
             End If
             Me.Dispose()
@@ -104,9 +104,9 @@ Public Class Chicken
             End If
         Next
         If ChickenOld >= 4 Then
-            CType(Me.Parent.Controls.OfType(Of Label)().ElementAt(0), Label).Text += 200
+            Me.Parent.Controls.OfType(Of Label)().ElementAt(0).Text += 200
         Else
-            CType(Me.Parent.Controls.OfType(Of Label)().ElementAt(0), Label).Text += 100
+            Me.Parent.Controls.OfType(Of Label)().ElementAt(0).Text += 100
         End If
         TimerLay.Start()
 
