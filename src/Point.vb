@@ -71,7 +71,6 @@ Public Class Point
 
     Private Sub Point_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         GamePoint.Text = PassedText
-        Dim xpoint As Integer = Me.HighScore.Length
 
         ChickenTotal.Text = xchickentotal * 100
         CowTotal.Text = xcowtotal * 100
