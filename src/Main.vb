@@ -52,7 +52,7 @@ Public Class Main
     End Sub
 
 
-    Private Sub BtnMainQuit_MouseUp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMainQuit.Click
+    Private Sub BtnMainQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMainQuit.Click
         FarmAnimalTimeStop()
         TimerGlobal.Stop()
 
