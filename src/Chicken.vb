@@ -63,7 +63,7 @@ Public Class Chicken
                 Dim NewPoint As New Point()
                 NewPoint.PassedText = Me.Parent.Controls.OfType(Of Label)().ElementAt(0).Text
                 NewPoint.HighScore = Me.Parent.Controls.OfType(Of Label)().ElementAt(9).Text
-                NewPoint.Killeds = Convert.ToInt64(Me.Parent.Controls.OfType(Of Label)().ElementAt(1).Text)
+                NewPoint.KilledTotals = Convert.ToInt64(Me.Parent.Controls.OfType(Of Label)().ElementAt(1).Text)
                 NewPoint.Show()
             End If
             Me.Dispose()

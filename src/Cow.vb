@@ -68,7 +68,7 @@ Public Class Cow
                 x = New Point
                 x.PassedText = Me.Parent.Controls.OfType(Of Label).ElementAt(0).Text
                 x.HighScore = Me.Parent.Controls.OfType(Of Label).ElementAt(9).Text
-                x.Killeds = Convert.ToInt64(Me.Parent.Controls.OfType(Of Label).ElementAt(1).Text)
+                x.KilledTotals = Convert.ToInt64(Me.Parent.Controls.OfType(Of Label).ElementAt(1).Text)
                 x.Show()
             End If
             ' Parent is only read above this line, because Dispose removes the cow from it.

@@ -60,9 +60,9 @@ Public Class Main
         Dim xPointScore As New ProtectTheGrandpasFarm.Point
         xPointScore.PassedText = LabelScore.Text
         xPointScore.HighScore = LabelHighest.Text
-        xPointScore.xchickentotal = ChickenTotal.Text
-        xPointScore.xcowtotal = CowTotal.Text
-        xPointScore.Killeds = KilledTotal.Text
+        xPointScore.ChickenTotals = ChickenTotal.Text
+        xPointScore.CowTotals = CowTotal.Text
+        xPointScore.KilledTotals = KilledTotal.Text
         xPointScore.Show()
     End Sub
 

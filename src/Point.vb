@@ -34,7 +34,7 @@ Public Class Point
         End Set
     End Property
 
-    Public Property xcowtotal() As Integer
+    Public Property CowTotals() As Integer
         Get
             Return _CowTotals
         End Get
@@ -43,7 +43,7 @@ Public Class Point
         End Set
     End Property
 
-    Public Property xchickentotal() As Integer
+    Public Property ChickenTotals() As Integer
         Get
             Return _ChickenTotals
         End Get
@@ -52,7 +52,7 @@ Public Class Point
         End Set
     End Property
 
-    Public Property Killeds() As Integer
+    Public Property KilledTotals() As Integer
         Get
             Return _KilledTotals
         End Get
@@ -72,9 +72,9 @@ Public Class Point
     Private Sub Point_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         GamePoint.Text = PassedText
 
-        ChickenTotal.Text = xchickentotal * 100
-        CowTotal.Text = xcowtotal * 100
-        Killed.Text = Killeds * 1000
+        ChickenTotal.Text = ChickenTotals * 100
+        CowTotal.Text = CowTotals * 100
+        Killed.Text = KilledTotals * 1000
 
         Dim xstring As String
         xstring = Me.HighScore.Replace(" ", "")
