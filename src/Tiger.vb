@@ -1,7 +1,5 @@
 Public Class Tiger
 
-    Inherits System.Windows.Forms.UserControl
-
     Private xLevel As Integer
 
     Public Property Level As Integer
