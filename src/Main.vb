@@ -128,7 +128,7 @@ Public Class Main
                 With x
                     .TimerChickenHunger.Enabled = False
                     .TimerBiten.Enabled = False
-                    .Timerlay.Enabled = False
+                    .TimerLay.Enabled = False
                 End With
             End If
         Next
@@ -138,7 +138,7 @@ Public Class Main
                 With x
                     .TimerCowHunger.Enabled = False
                     .TimerBiten.Enabled = False
-                    .timerproduce.Enabled = False
+                    .TimerProduce.Enabled = False
                 End With
             End If
         Next
